@@ -82,6 +82,7 @@ Partial Class EmblemGenerator
         Me.MainImage.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.MainImage.TabIndex = 4
         Me.MainImage.TabStop = False
+        Me.MainImage.WaitOnLoad = True
         '
         'Label19
         '
