@@ -89,11 +89,11 @@ Public Class EmblemGenerator
         ' Int(Rnd() * 18) yields 0 to 17, one per entry of the 18-entry colour lists.
         Dim secondaryEmblem As Integer = Int(Rnd() * (17 - 0 + 1)) + 0
         Dim background As Integer
-        Dim emblem As Integer = Int(Rnd() * (64 - 0 + 1)) + 0
+        Dim emblem As Integer = Int(Rnd() * (63 - 0 + 1)) + 0
         primaryEmblem = Int(Rnd() * (17 - 0 + 1)) + 0
         primaryPlayer = Int(Rnd() * (17 - 0 + 1)) + 0
         secondaryPlayer = Int(Rnd() * (17 - 0 + 1)) + 0
-        background = Int(Rnd() * (32 - 0 + 1)) + 0
+        background = Int(Rnd() * (31 - 0 + 1)) + 0
         ' Each assignment that changes an index raises that list's handler, which reads all six
         ' lists. The last handler to fire already sees every new value, so its address is the one
         ' that stays.
