@@ -4,13 +4,14 @@
 # The stand-in stops when the program or the tests end.
 set -e
 cd "$(dirname "$0")"
-port=${EMBLEM_SERVICE_PORT:-8750}
+port=8750
 dotnet build stubs -v q -nologo
 if [ "$1" = test ]; then dotnet build tests -v q -nologo; else dotnet build src -v q -nologo; fi
 mono stubs/bin/Debug/net48/EmblemService.exe "$port" &
 stand_in=$!
 trap 'kill $stand_in' EXIT
-export http_proxy=http://127.0.0.1:$port MONO_IOMAP=all
+until (printf 'GET / HTTP/1.0\r\n\r\n' >/dev/tcp/127.0.0.1/$port) 2>/dev/null; do kill -0 $stand_in; sleep 0.2; done
+export http_proxy=http://127.0.0.1:$port
 if [ "$1" = test ]; then
   dotnet test tests --no-build
 else
