@@ -10,7 +10,9 @@ if [ "$1" = test ]; then dotnet build tests -v q -nologo; else dotnet build src 
 mono stubs/bin/Debug/net48/EmblemService.exe "$port" &
 stand_in=$!
 trap 'kill $stand_in' EXIT
-until (printf 'GET / HTTP/1.0\r\n\r\n' >/dev/tcp/127.0.0.1/$port) 2>/dev/null; do kill -0 $stand_in; sleep 0.2; done
+until (exec 3<>/dev/tcp/127.0.0.1/$port && printf 'GET / HTTP/1.0\r\n\r\n' >&3 && cat <&3) >/dev/null 2>&1; do
+  kill -0 $stand_in; sleep 0.2
+done
 export http_proxy=http://127.0.0.1:$port
 if [ "$1" = test ]; then
   dotnet test tests --no-build
