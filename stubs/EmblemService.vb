@@ -44,7 +44,7 @@ Module EmblemService
     End Sub
 
     ''' <summary>
-    ''' halo2emblem.ashx: s × s, the player colours 0 and 1 split the background at a height set by b,
+    ''' halo2emblem.ashx: s × s (1 × 1 for the s=0 at the size bar's far left), the player colours 0 and 1 split the background at a height set by b,
     ''' and the emblem colours 2 and 3 fill two discs whose width is set by f. A position outside the
     ''' colour lists, such as the -1 of a list not yet set, draws black. emblem.asp: 90 × 90, its
     ''' colours and disc drawn from the characters of gt.
@@ -57,7 +57,7 @@ Module EmblemService
         Next
         Select Case address.AbsolutePath.ToLowerInvariant()
             Case "/stats/halo2emblem.ashx"
-                Dim size As Integer = CInt(query("s"))
+                Dim size As Integer = Math.Max(CInt(query("s")), 1)
                 Return Paint(size, Colour(query("0")), Colour(query("1")), size * (CInt(query("b")) + 1) \ 33, Colour(query("2")), Colour(query("3")), size * (CInt(query("f")) + 1) \ 65)
             Case "/emblem.asp"
                 Dim tag As String = query("gt")
