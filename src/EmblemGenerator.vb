@@ -3,7 +3,7 @@
 ''' the size bar rebuilds the address from all six lists and the size bar.
 ''' </summary>
 Public Class EmblemGenerator
-    Private Sub PPC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryPlayerColor1.SelectedIndexChanged
+    Private Sub PrimaryPlayerColor1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryPlayerColor1.SelectedIndexChanged
         ' Set before the address so the loading picture stands in until the image at the new
         ' address replaces it.
         MainImage.Image = Loading.Image
@@ -13,17 +13,17 @@ Public Class EmblemGenerator
         MainImage.ImageLocation = "http://www.bungie.net/Stats/halo2emblem.ashx?s=" & ImageSize.Value & "&0=" & PrimaryPlayerColor1.SelectedIndex & "&1=" & SecondaryPlayerColor1.SelectedIndex & "&2=" & PrimaryEmblemColor1.SelectedIndex & "&3=" & SecondaryEmblemColor1.SelectedIndex & "&f=" & Emblem1.SelectedIndex & "&b=" & Background1.SelectedIndex & "&fl=1&.jpg"
     End Sub
 
-    Private Sub SPC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryPlayerColor1.SelectedIndexChanged
+    Private Sub SecondaryPlayerColor1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryPlayerColor1.SelectedIndexChanged
         MainImage.Image = Loading.Image
         MainImage.ImageLocation = "http://www.bungie.net/Stats/halo2emblem.ashx?s=" & ImageSize.Value & "&0=" & PrimaryPlayerColor1.SelectedIndex & "&1=" & SecondaryPlayerColor1.SelectedIndex & "&2=" & PrimaryEmblemColor1.SelectedIndex & "&3=" & SecondaryEmblemColor1.SelectedIndex & "&f=" & Emblem1.SelectedIndex & "&b=" & Background1.SelectedIndex & "&fl=1&.jpg"
     End Sub
 
-    Private Sub PEC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryEmblemColor1.SelectedIndexChanged
+    Private Sub PrimaryEmblemColor1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryEmblemColor1.SelectedIndexChanged
         MainImage.Image = Loading.Image
         MainImage.ImageLocation = "http://www.bungie.net/Stats/halo2emblem.ashx?s=" & ImageSize.Value & "&0=" & PrimaryPlayerColor1.SelectedIndex & "&1=" & SecondaryPlayerColor1.SelectedIndex & "&2=" & PrimaryEmblemColor1.SelectedIndex & "&3=" & SecondaryEmblemColor1.SelectedIndex & "&f=" & Emblem1.SelectedIndex & "&b=" & Background1.SelectedIndex & "&fl=1&.jpg"
     End Sub
 
-    Private Sub SEC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryEmblemColor1.SelectedIndexChanged
+    Private Sub SecondaryEmblemColor1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryEmblemColor1.SelectedIndexChanged
         MainImage.Image = Loading.Image
         MainImage.ImageLocation = "http://www.bungie.net/Stats/halo2emblem.ashx?s=" & ImageSize.Value & "&0=" & PrimaryPlayerColor1.SelectedIndex & "&1=" & SecondaryPlayerColor1.SelectedIndex & "&2=" & PrimaryEmblemColor1.SelectedIndex & "&3=" & SecondaryEmblemColor1.SelectedIndex & "&f=" & Emblem1.SelectedIndex & "&b=" & Background1.SelectedIndex & "&fl=1&.jpg"
     End Sub
